@@ -1,0 +1,8 @@
+using System.Windows;
+
+namespace poker
+{
+    public partial class App : Application
+    {
+    }
+}

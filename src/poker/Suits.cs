@@ -1,0 +1,7 @@
+namespace poker
+{
+    public enum Suits
+    {
+        Spade, Club, Heart, Diamond, Joker, Null
+    }
+}
