@@ -30,13 +30,15 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Takes the blind from the player's money, records it as bet slot 0, marks the player as
-    ''' playing and adds the same amount to the pot.
+    ''' playing and adds the same amount to the pot. A player short of the blind goes all in with
+    ''' what it has.
     ''' </summary>
     Public Sub PICCOLO_BUIO(ByVal Giocatore_Piccolo_buio As Integer)
-        cGiocatore(Giocatore_Piccolo_buio).SCALA_SOLDI(cPiccoloBuio)
-        cGiocatore(Giocatore_Piccolo_buio).IMPOSTA_PUNTATA(0, cPiccoloBuio)
-        cGiocatore(Giocatore_Piccolo_buio).IMPOSTA_STATO_GIOCATORE(cGioco)
-        cPiatto.AGGIUNGI_SOLDI(cPiccoloBuio)
+        Dim Buio As Integer = Math.Min(cPiccoloBuio, cGiocatore(Giocatore_Piccolo_buio).RITORNA_SOLDI_GIOCATORE)
+        cGiocatore(Giocatore_Piccolo_buio).SCALA_SOLDI(Buio)
+        cGiocatore(Giocatore_Piccolo_buio).IMPOSTA_PUNTATA(0, Buio)
+        cGiocatore(Giocatore_Piccolo_buio).IMPOSTA_STATO_GIOCATORE(If(Buio < cPiccoloBuio, cAllIn, cGioco))
+        cPiatto.AGGIUNGI_SOLDI(Buio)
     End Sub
 
     Public Sub REFRESH_SOLDI_GIOCATORE(ByVal NumeroGiocatore As Integer)
@@ -351,10 +353,11 @@ Partial Public Class Form1
         MaxPunt = 0
         SecPunt = 0
 
-        ' Seats are compared by index, and seats outside play keep 0. Equal top scores are joined
-        ' as seat numbers with no separator, e.g. "25" for seats 2 and 5. While MaxPunt is still
-        ' 0, zero-score seats are appended too. A higher score later replaces the whole string.
+        ' Seats are compared by index, and seats outside play keep 0 and are passed over. Equal top
+        ' scores are joined as seat numbers with no separator, e.g. "25" for seats 2 and 5. A
+        ' higher score later replaces the whole string.
         For TerzGiro = 0 To cNumeroGiocatoriGlobali
+            If ArreyPuntiGiocatori(TerzGiro) = 0 Then Continue For
             If ArreyPuntiGiocatori(TerzGiro) >= MaxPunt Then
                 If ArreyPuntiGiocatori(TerzGiro) = MaxPunt Then
                     GiocatoreSingolo &= TerzGiro
@@ -365,7 +368,8 @@ Partial Public Class Form1
             End If
         Next TerzGiro
         ' The runner-up is the highest score below MaxPunt, with ties joined the same way.
-        For QuartoGiro = 0 To UltimoGiocatore
+        For QuartoGiro = 0 To cNumeroGiocatoriGlobali
+            If ArreyPuntiGiocatori(QuartoGiro) = 0 Then Continue For
             If ArreyPuntiGiocatori(QuartoGiro) <> MaxPunt Then
                 If ArreyPuntiGiocatori(QuartoGiro) >= SecPunt Then
                     If ArreyPuntiGiocatori(QuartoGiro) = SecPunt Then

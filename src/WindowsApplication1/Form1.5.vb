@@ -570,7 +570,10 @@ Partial Public Class Form1
 
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-
+        ' Until the number of players is chosen PANSfondo covers the table. Being added first puts
+        ' it in front on Windows; Mono stacks it behind and restacks only on a change of order.
+        PANSfondo.SendToBack()
+        PANSfondo.BringToFront()
 
     End Sub
 
@@ -628,18 +631,19 @@ Partial Public Class Form1
 
     Public Sub IMPOSTAZIONE_AUMENTO_PUNTATA()
 
-        ' Sets the shared cPuntata itself to 1, not only the display, so later code sees a minimum
-        ' bet of 1.
-        If cPuntata = 0 Then cPuntata = 1 'caso in cui main privilige
+        ' The box shows at least 1 when nobody has bet yet; cPuntata itself stays as it is, so a
+        ' bet of 1 is a raise.
+        Dim PuntataMinima As Integer = cPuntata
+        If PuntataMinima = 0 Then PuntataMinima = 1 'caso in cui main privilige
 
         CMDDiminuisciPuntata.Enabled = False
         CMDAumentaPuntata.Enabled = True
 
-        ' The box shows the smaller of cPuntata and player 0's money. When that amount cannot be
+        ' The box shows the smaller of that bet and player 0's money. When that amount cannot be
         ' exceeded, increasing is disabled.
-        If cPuntata < cGiocatore(0).RITORNA_SOLDI_GIOCATORE Then
+        If PuntataMinima < cGiocatore(0).RITORNA_SOLDI_GIOCATORE Then
 
-            TXTPuntata.Text = cPuntata
+            TXTPuntata.Text = PuntataMinima
 
         Else
 

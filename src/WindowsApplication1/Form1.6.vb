@@ -10,6 +10,10 @@ Partial Public Class Form1
     Sub GESTISCI_DECISIONE_GIOCATORE(ByVal NumeroGiocatore As Integer, ByVal DecisioneGiocatore As String, ByVal Puntata As Integer)
         Dim cSIS As Integer
 
+        ' As in RILANCIO, a seat short of the bet goes all in with what it has, and a seat already
+        ' all in stays so.
+        If cGiocatore(NumeroGiocatore).RITORNA_STATO_GIOCATORE = cAllIn Or (DecisioneGiocatore = cGioco And Puntata > cGiocatore(NumeroGiocatore).RITORNA_SOLDI_GIOCATORE) Then DecisioneGiocatore = cAllIn
+
         ' The state is stored whatever the decision, so a string matching none of the cases
         ' changes only the state.
         cGiocatore(NumeroGiocatore).IMPOSTA_STATO_GIOCATORE(DecisioneGiocatore)
@@ -112,6 +116,7 @@ Partial Public Class Form1
         MODIFICA_ARREY_POSIZIONE_GIOCATORI(False)
         NUOVA_MANO()
         PICCOLO_BUIO(cArreyGiocatori(0))
+        REFRESH_SOLDI_PIATTO()
         REFRESH_SOLDI_GIOCATORE(cArreyGiocatori(0))
         CType(Me.Controls("Giocatore" & cArreyGiocatori(0)), Label).Text = cSTRPiccoloBuio
         ' Starts at 1 because entry 0 has already paid the small blind.
@@ -272,9 +277,11 @@ Partial Public Class Form1
         End If
 
         cFine_Turno = False
-        ' When all but one have folded, the hand is treated as its last round.
+        ' When all but one have folded nobody is left to match a raise, so the hand ends here.
         If SOLO_UN_GIOCATORE_IN_GIOCO() = 0 Then
-            CNumeroDiMano = 6
+            Timer1.Stop()
+            FINE_PARTITA()
+            Exit Sub
         End If
 
         Select Case CNumeroDiMano
@@ -370,7 +377,8 @@ Partial Public Class Form1
         MODIFICA_ARREY_POSIZIONE_GIOCATORI(True)
         RESETTA_VARIABILI_TIMER()
         FAI_SCALARE_ARREY_GIOCATORI()
-        IMPOSTAZIONI_NUOVA_MANO()
+        ' With a single seat left the match is over, so no new hand is offered.
+        If cArreyGiocatori.Length > 1 Then IMPOSTAZIONI_NUOVA_MANO()
         cPiatto.RIAZZERA_PIATTO()
         REFRESH_SOLDI_PIATTO()
         CONTROLLA_SOLDI()

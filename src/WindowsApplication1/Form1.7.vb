@@ -339,7 +339,13 @@ Partial Public Class Form1
                 Case cGioco
                     ' This uses the amount RILANCIO stored in the field just before stopping
                     ' TimerRilancio, and restarting the timer resumes the walk at the next seat.
+                    ' Short of it, the human goes all in with what he has, as RILANCIO does.
+                    If CDifferenzaDaAggiungereNelPiatto > cGiocatore(0).RITORNA_SOLDI_GIOCATORE Then
+                        CDifferenzaDaAggiungereNelPiatto = cGiocatore(0).RITORNA_SOLDI_GIOCATORE
+                        cGiocatore(0).IMPOSTA_STATO_GIOCATORE(cAllIn)
+                    End If
                     cGiocatore(0).SCALA_SOLDI(CDifferenzaDaAggiungereNelPiatto)
+                    cGiocatore(0).IMPOSTA_PUNTATA(CNumeroDiMano - 3, cGiocatore(0).RITORNA_PUNTATA(CNumeroDiMano - 3) + CDifferenzaDaAggiungereNelPiatto)
                     cPiatto.AGGIUNGI_SOLDI(CDifferenzaDaAggiungereNelPiatto)
                     REFRESH_SOLDI_PIATTO()
                     CType(Me.Controls("Giocatore" & 0), Label).Text = "Vengo a vedere:" & CDifferenzaDaAggiungereNelPiatto & " fish."
@@ -394,15 +400,16 @@ Partial Public Class Form1
                 Dim soldi_giocatore_in_esame As Integer
                 soldi_giocatore_in_esame = cGiocatore(nNGiocatoreRilancio).RITORNA_SOLDI_GIOCATORE
                 ' Seat 0 is the human, so the timer stops and the walk waits for a button,
-                ' skipping the random delay.
-                If nNGiocatoreRilancio = 0 Then
+                ' skipping the random delay. Owing nothing, at his own raise, he is not asked,
+                ' since the walk may end at his seat and go on without him.
+                If nNGiocatoreRilancio = 0 And CDifferenzaDaAggiungereNelPiatto > 0 Then
                     'umano
                     Me.CDifferenzaDaAggiungereNelPiatto = CDifferenzaDaAggiungereNelPiatto
                     LBLDecisioneGiocatore.Text = "è il tuo turno" & Chr(13) & Chr(10) & "decidi se andare a vedere ... "
                     IMPOSTAZIONI_TURNO_GIOCATORE(False)
                     TimerRilancio.Stop()
                     GoTo SaltaAttesa
-                Else
+                ElseIf nNGiocatoreRilancio <> 0 Then
                     ' A computer seat folds when the amount owed exceeds its cRilancioMassimo, and
                     ' its cards are turned face down.
                     If CDifferenzaDaAggiungereNelPiatto > cGiocatore(nNGiocatoreRilancio).cRilancioMassimo Then
@@ -425,9 +432,7 @@ Partial Public Class Form1
                             cGiocatore(nNGiocatoreRilancio).IMPOSTA_STATO_GIOCATORE(cAllIn)
                             cPiatto.AGGIUNGI_SOLDI(soldi_giocatore_in_esame)
                             REFRESH_SOLDI_PIATTO()
-                            ' This writes the single cPuntata field of the seat, not the per-round
-                            ' array summed by RITORNA_PUNTATE_COMPLESSIVE.
-                            cGiocatore(nNGiocatoreRilancio).IMPOSTA_PUNTATA_GIOCATORE(cGiocatore(nNGiocatoreRilancio).RITORNA_PUNTATA(CNumeroDiMano - 3) + CDifferenzaDaAggiungereNelPiatto)
+                            cGiocatore(nNGiocatoreRilancio).IMPOSTA_PUNTATA(CNumeroDiMano - 3, cGiocatore(nNGiocatoreRilancio).RITORNA_PUNTATA(CNumeroDiMano - 3) + soldi_giocatore_in_esame)
                             CType(Me.Controls("Giocatore" & nNGiocatoreRilancio), Label).Text = "Vengo a vedere:" & soldi_giocatore_in_esame & " fish."
                             REFRESH_SOLDI_GIOCATORE(nNGiocatoreRilancio)
                         End If
@@ -471,6 +476,10 @@ SaltaAttesa:
         Dim i As Integer
         'NON SO IN QUALE ARREY SONO SEDUTI QUINDI DA 0 A 6, NON A CASO
         For i = 0 To cNumeroGiocatoriGlobali
+            ' The bets of the hand just played are cleared for the next one.
+            For Giro As Integer = 0 To 3
+                cGiocatore(i).IMPOSTA_PUNTATA(Giro, 0)
+            Next
 
             ' Exactly 0 fish marks Game Over, and any other value, negative included, makes the
             ' seat ready again.
@@ -536,8 +545,8 @@ SaltaAttesa:
         Dim Ciclo As Integer = 0
         Do
             abbiamo_superato_i_soldi = False
-            For i As Integer = 0 To CNumeroGiocatori
-                'AZZERATO DALLA FUNZIONE PRECEDENTE
+            For i As Integer = 0 To cNumeroGiocatoriGlobali
+                'AZZERATO A OGNI NUOVA MANO DA MODIFICA_STATO_GIOCATORE_FINE_PARTITA
                 str_puntate_giocatore = cGiocatore(i).RITORNA_PUNTATA_GIOCATORE_SPECIFICA(Ciclo)
                 puntate_giocatore_vincente = cGiocatore(Giocatore_Vincente).RITORNA_PUNTATA_GIOCATORE_SPECIFICA(Ciclo)
                 'prendo il valore minino 
