@@ -229,6 +229,9 @@ Partial Public Class Form1
         Dim I As Integer
         Dim Valore As Integer
 
+        ' With all but one folded nobody is asked to act, and the tick goes straight to the end.
+        If SOLO_UN_GIOCATORE_IN_GIOCO() = 0 Then cFine_TurnoUMANO = True
+
         If Not cFine_TurnoUMANO Then
             cRilancio = False
 
