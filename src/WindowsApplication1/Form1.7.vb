@@ -309,13 +309,9 @@ Partial Public Class Form1
                         GESTISCI_DECISIONE_GIOCATORE(0, cLascio, cPiccoloBuio)
                         Timer1.Start()
                         If cFine_Turno = True Then
-                            ' On CNumeroDiMano 6 no card is left to turn, so only cFine_TurnoUMANO
-                            ' is set.
-                            If CNumeroDiMano <> 6 Then
-                                GIRA_CARTA_SINGOLA()
-                            Else
-                                cFine_TurnoUMANO = True
-                            End If
+                            ' As after his bet, the next tick ends the round, so the seats before
+                            ' him still match a raise made in it before a card is turned.
+                            cFine_TurnoUMANO = True
                         End If
                         cFine_Turno = False
                     End If

@@ -142,13 +142,27 @@ Public Class Form1Tests
             Assert.Equal(3, Tavolo.cGiocatore(0).RITORNA_PUNTATA(1))
         End Using
 
+        ' His fold on the flop, last to act, after seat 2 raised 3 over seat 1's check: seat 1
+        ' still matches the raise or folds before the next card is turned.
         Using Tavolo As Form1 = Apri(2)
             Tavolo.CMDNuovaMano.PerformClick()
+            Tavolo.cGiocatore(2).cCarte = "AQAF"
             Aspetta(Function() TurnoUmano(Tavolo))
+            Tavolo.CMDGioco.PerformClick()
+            Aspetta(Function() TurnoUmano(Tavolo) AndAlso Tavolo.CNumeroDiMano = 4)
+            Tavolo.cGiocatore(1).IMPOSTA_STATO_GIOCATORE(Tavolo.cVedo)
+            Tavolo.cGiocatore(1).IMPOSTA_PUNTATA(1, 0)
+            Tavolo.cGiocatore(2).IMPOSTA_PUNTATA(1, 3)
+            Tavolo.cPuntata = 3
+            Tavolo.cRilancioGlobale = True
+            Tavolo.cNGiocatoreRilancio = 1
             Tavolo.CMDLascia.PerformClick()
             Assert.Equal(Tavolo.cLascio, Tavolo.cGiocatore(0).RITORNA_STATO_GIOCATORE)
             Assert.Same(Tavolo.PICRetroA.Image, Tavolo.Carta0G1.Image)
-            Assert.Equal(25, Tavolo.cGiocatore(0).RITORNA_SOLDI_GIOCATORE)
+            Assert.Equal(24, Tavolo.cGiocatore(0).RITORNA_SOLDI_GIOCATORE)
+
+            Aspetta(Function() Tavolo.CNumeroDiMano = 5)
+            Assert.True(Tavolo.cGiocatore(1).RITORNA_PUNTATA(1) = 3 OrElse Tavolo.cGiocatore(1).RITORNA_STATO_GIOCATORE = Tavolo.cLascio)
         End Using
     End Sub
 
