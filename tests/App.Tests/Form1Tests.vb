@@ -152,6 +152,7 @@ Public Class Form1Tests
             Aspetta(Function() TurnoUmano(Tavolo) AndAlso Tavolo.CNumeroDiMano = 4)
             Tavolo.cGiocatore(1).IMPOSTA_STATO_GIOCATORE(Tavolo.cVedo)
             Tavolo.cGiocatore(1).IMPOSTA_PUNTATA(1, 0)
+            Tavolo.cGiocatore(2).IMPOSTA_STATO_GIOCATORE(Tavolo.cGioco)
             Tavolo.cGiocatore(2).IMPOSTA_PUNTATA(1, 3)
             Tavolo.cPuntata = 3
             Tavolo.cRilancioGlobale = True
@@ -176,6 +177,7 @@ Public Class Form1Tests
 
             ' Seat 1 raised 3 on the flop, and seat 2 and the human, last, folded to it.
             Dim Rilancio As Integer = Tavolo.cGiocatore(1).RITORNA_PUNTATA(1) + 3
+            Tavolo.cGiocatore(1).IMPOSTA_STATO_GIOCATORE(Tavolo.cGioco)
             Tavolo.cGiocatore(1).SCALA_SOLDI(3)
             Tavolo.cGiocatore(1).IMPOSTA_PUNTATA(1, Rilancio)
             Tavolo.cPiatto.AGGIUNGI_SOLDI(3)
