@@ -2095,6 +2095,7 @@ namespace IOApp
 			//Calculate the total chip value in play ie total1 + reBuys + addOns
 			int total2 = total1 + reBuyChipsInPlay + addOnChipsInPlay;
 			labTotalChips.Text = total2.ToString();
+			txtTotalChips.Text = total2.ToString();
 
 			//Calculate the average chip count ie total2 / playersRemaining
 			int temp = Convert.ToInt32(this.labPlayersLeft.Text);

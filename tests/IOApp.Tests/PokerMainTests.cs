@@ -136,6 +136,7 @@ public class PokerMainTests : IDisposable
 		Assert.Equal("100", Text("txtTotPer"));
 		Assert.Equal("£230.00", Text("txtTotPay"));
 		Assert.Equal("10000", Text("labTotalStartingChips"));
+		Assert.Equal("10000", Text("txtTotalChips"));
 	}
 
 	[Fact]
