@@ -2184,7 +2184,8 @@ namespace IOApp
 				case "TabPage: {Blinds}" :
 					lstBlinds.Focus();
 					lstBlinds.Select();
-					lstBlinds.Items[0].Selected = true;
+					if (lstBlinds.Items.Count > 0)
+						lstBlinds.Items[0].Selected = true;
 					break;
 			}
 		}
@@ -2313,19 +2314,25 @@ namespace IOApp
 			FileStream fStream = new FileStream(CurrentFilePath, FileMode.OpenOrCreate, 
 																FileAccess.Read, FileShare.ReadWrite);
 			StreamReader sReader = new StreamReader(fStream);
-			while ((str = sReader.ReadLine()) != null) 
+			try
 			{
-				if (str != "") 
+				while ((str = sReader.ReadLine()) != null) 
 				{
-					string[] rec = new string[100];
-					rec = str.Split(Convert.ToChar(","));
-					add_blindsAL(Convert.ToInt32(rec[0]), Convert.ToInt32(rec[1]), Convert.ToInt32(rec[2]));
-					rec = null;
+					if (str != "") 
+					{
+						string[] rec = new string[100];
+						rec = str.Split(Convert.ToChar(","));
+						add_blindsAL(Convert.ToInt32(rec[0]), Convert.ToInt32(rec[1]), Convert.ToInt32(rec[2]));
+						rec = null;
+					}
 				}
 			}
-			sReader.Close();
+			finally
+			{
+				sReader.Close();
+				fStream.Close();
+			}
 			sReader = null;
-			fStream.Close();
 			fStream = null;
 			blindsAL.Sort();
 			loadArrayIntoList();
@@ -2420,7 +2427,8 @@ namespace IOApp
 				MessageBox.Show("No item was selected in the list", "QZ Poker Tournament");
 				lstBlinds.Focus();
 				lstBlinds.Select();
-				lstBlinds.Items[0].Selected = true;
+				if (lstBlinds.Items.Count > 0)
+					lstBlinds.Items[0].Selected = true;
 				return;
 			}
 
@@ -2535,7 +2543,8 @@ namespace IOApp
 				MessageBox.Show("No item was selected in the list", "QZ Poker Tournament");
 				lstBlinds.Focus();
 				lstBlinds.Select();
-				lstBlinds.Items[0].Selected = true;
+				if (lstBlinds.Items.Count > 0)
+					lstBlinds.Items[0].Selected = true;
 				return;
 			}
 
@@ -2617,7 +2626,9 @@ namespace IOApp
 					{
 						if (tHour == 0) 
 						{
-							//Change the level
+							//Change the level, unless the last one has already finished
+							if (currentLevel > lstBlinds.Items.Count)
+								return;
 							currentLevel++;
 
 							SoundPlayer sound = new SoundPlayer(@"C:\Windows\Media\tada.wav");
@@ -2628,6 +2639,7 @@ namespace IOApp
 						} 
 						else 
 						{
+							tSec = 59;
 							tMin = 59;
 							tHour--;
 						}

@@ -21,7 +21,7 @@ public class PokerMainTests : IDisposable
 	{
 		Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory;
 		blindsFile = Path.Combine(Environment.CurrentDirectory, "Files", "blinds.csv");
-		File.WriteAllText(blindsFile, "50,100,15\n25,50,1\n100,200,20\n");
+		File.WriteAllText(blindsFile, "50,100,15\n25,50,1\n100,200,60\n");
 		main = new PokerMain();
 		main.Show();
 	}
@@ -182,10 +182,10 @@ public class PokerMainTests : IDisposable
 	public void BlindLevelsAreInsertedEditedAndDeletedInTheListAndTheFile()
 	{
 		Get<TabControl>("tabMain").SelectedTab = Get<TabPage>("tabBlinds");
-		Assert.Equal(new[] { "25,50,1", "50,100,15", "100,200,20" }, Levels());
+		Assert.Equal(new[] { "25,50,1", "50,100,15", "100,200,60" }, Levels());
 
 		Assert.Equal(new[] { "QZ Poker tournament" }, Answer("btnInsertItem_Click", new[] { "75", "x", "10" }, new[] { "75", "150", "10" }));
-		Assert.Equal(new[] { "25,50,1", "50,100,15", "75,150,10", "100,200,20" }, Levels());
+		Assert.Equal(new[] { "25,50,1", "50,100,15", "75,150,10", "100,200,60" }, Levels());
 
 		Get<ListView>("lstBlinds").Items[1].Selected = true;
 		Answer("btnEditItem_Click", new[] { "50", "100", "12" });
@@ -195,8 +195,20 @@ public class PokerMainTests : IDisposable
 		Answer("btnEditItem_Click", (string[])null);
 		Raise("btnDeleteItem_Click");
 
-		Assert.Equal(new[] { "50,100,12", "75,150,10", "100,200,20" }, Levels());
-		Assert.Equal(new[] { "50,100,12", "75,150,10", "100,200,20" }, File.ReadAllLines(blindsFile));
+		Assert.Equal(new[] { "50,100,12", "75,150,10", "100,200,60" }, Levels());
+		Assert.Equal(new[] { "50,100,12", "75,150,10", "100,200,60" }, File.ReadAllLines(blindsFile));
+
+		//With every level deleted, the tab and a click with nothing selected keep the form up.
+		for (int level = 0; level < 3; level++)
+		{
+			Get<ListView>("lstBlinds").Items[0].Selected = true;
+			Raise("btnDeleteItem_Click");
+		}
+		Get<TabControl>("tabMain").SelectedTab = Get<TabPage>("tabBasicSetup");
+		Get<TabControl>("tabMain").SelectedTab = Get<TabPage>("tabBlinds");
+		Assert.Equal(new[] { "QZ Poker Tournament" }, Answer("btnDeleteItem_Click"));
+		Assert.Equal(new[] { "QZ Poker Tournament" }, Answer("btnEditItem_Click"));
+		Assert.Empty(File.ReadAllLines(blindsFile));
 	}
 
 	[Fact]
@@ -224,6 +236,16 @@ public class PokerMainTests : IDisposable
 		Raise("btnNextLevel_Click");
 		Assert.Equal("100 / 200", Text("labCurrentBlinds"));
 		Assert.Equal("Finished", Text("labNextBlinds"));
+
+		//An hour's level counts down past the hour, and the last level ends once.
+		Raise("timerPoker_Tick");
+		Assert.Equal("0:59:59", Text("labTimeRemaining"));
+		for (int second = 0; second < 3601; second++)
+			Raise("timerPoker_Tick");
+		Assert.Equal("Finished", Text("labCurrentBlinds"));
+		Raise("btnPrevLevel_Click");
+		Assert.Equal("100 / 200", Text("labCurrentBlinds"));
+
 		Raise("btnPrevLevel_Click");
 		Raise("btnPrevLevel_Click");
 		Assert.Equal("25 / 50", Text("labCurrentBlinds"));
