@@ -337,7 +337,7 @@ Partial Public Class Form1
                 End If
                 'assegna il punteggio al giocatore
                 PuntiGiocatoreVincitore = RITORNA_NUMERO_DAL_TIPO_DI_CARTA(CartaGioco, False) * 10000000
-                PuntiGiocatoreVincitore += RITORNA_NUMERO_DAL_TIPO_DI_CARTA(TipoGioco, True) * 10000 + PuntoSecondoDoppia * 10 + PuntoCartaFinale
+                PuntiGiocatoreVincitore += RITORNA_NUMERO_DAL_TIPO_DI_CARTA(TipoGioco, True) * 10000 + PuntoSecondoDoppia * 100 + PuntoCartaFinale
 
                 ArreyPuntiGiocatori(NumGiocatore) = PuntiGiocatoreVincitore
 
@@ -440,7 +440,7 @@ Partial Public Class Form1
     Public Function CONTA_NUMERO_GIOCATORI_IN_GIOCO_FINE_PARTITA() As Integer
         ' Walks every seat, not only cArreyGiocatori, and here cVedo does not count as active.
         ' With 6 seats (cNumeroGiocatoriGlobali = 5) and one out it returns 4 and sets
-        ' CNumeroGiocatori to 3.
+        ' CNumeroGiocatori to 4.
         Dim ContatorePass As Integer = cNumeroGiocatoriGlobali
         For X1 = 0 To cNumeroGiocatoriGlobali
             Dim StatoGioc As String = cGiocatore(X1).RITORNA_STATO_GIOCATORE
@@ -454,7 +454,7 @@ Partial Public Class Form1
                 End Select
             End If
         Next X1
-        CNumeroGiocatori = ContatorePass - 1
+        CNumeroGiocatori = ContatorePass
         Return ContatorePass
     End Function
 
@@ -664,6 +664,11 @@ Partial Public Class Form1
                     End If
                     TrovatoDoppia = True
                 Case 3 'rilevo tris
+                    ' A second three of a kind is higher, and the first one makes the pair.
+                    If TrovatoTris Then
+                        PrimaCarta = Tris
+                        TrovatoDoppia = True
+                    End If
                     TrovatoTris = True
                     Tris = TrovatoCarta
                 Case 4 'rilevo poker
@@ -680,9 +685,8 @@ Partial Public Class Form1
         Colore = PRESENZA_COLORE(Carte)
         ' The four-of-a-kind rank is held in Full.
         If TrovatoPoker Then Return "P" & Full
-        ' PrimaCarta is the first pair found, so the code is the three-of-a-kind rank followed by
-        ' the pair rank, e.g. "FKQ".
-        If TrovatoFull Then Return "F" & Tris & PrimaCarta
+        ' The code is the three-of-a-kind rank followed by the highest pair rank, e.g. "FKQ".
+        If TrovatoFull Then Return "F" & Tris & If(TrovatoDoppiaCoppia, SecondaCarta, PrimaCarta)
         ' PRESENZA_COLORE signals no flush with "0". Any other value is appended as the suit code.
         If Colore <> "0" Then Return "L" & Colore ''non colore
         If Scala <> "" Then Return "S" & Scala

@@ -429,13 +429,17 @@ Partial Public Class Form1
 
         ' The player bets only with money strictly greater than the bet; equal or less goes
         ' all-in. Only a bet strictly above cPuntata raises, and it updates the shared cPuntata
-        ' and cRilancio. Any other bet folds.
+        ' and cRilancio. A bet equal to cPuntata calls it, and a lower one folds.
         If cGiocatore(NGiocatore).RITORNA_SOLDI_GIOCATORE > Variabile2 Then
 
             If Variabile2 > cPuntata Then
 
                 cRilancio = True
                 cPuntata = Variabile2
+                StringaDaEseguire = cGioco
+
+            ElseIf Variabile2 = cPuntata Then
+
                 StringaDaEseguire = cGioco
 
             Else

@@ -179,7 +179,7 @@ Partial Public Class Form1
         LBLDecisioneGiocatore.Text = "Si gira la carta ... "
         Dim I As Integer = CONTA_NUMERO_GIOCATORI_IN_GIOCO()
         MODIFICA_ARREY_POSIZIONE_GIOCATORI(False)
-        LBLDecisioneGiocatore.Text &= vbCrLf & vbCrLf & "Numero di Giocatori: " & I
+        LBLDecisioneGiocatore.Text &= vbCrLf & vbCrLf & "Numero di Giocatori: " & I + 1
         CANCELLA_DECISIONI_GIOCATORI()
         AGGIUNGI_NUOVA_CARTA()
     End Sub
@@ -404,8 +404,7 @@ Partial Public Class Form1
         If SIS <> Temp Then
             Dim R As Integer
             R = Temp - SIS
-            ' This overwrites rather than adds, and the next new hand puts it into the pot. R is
-            ' negative when rounding paid out more than the pot held.
+            ' This overwrites rather than adds, and the next new hand puts it into the pot.
             cSoldiNonDati = R
             LBLDecisioneGiocatore.Text &= "Il piatto del prossimo giro parte da " & R & " fish"
         End If
@@ -428,9 +427,9 @@ Partial Public Class Form1
         ContN = 0
         Try
             lunghezza = GiocatoreVincitorePIATTO.Length
-            ' An empty winner string gives an empty array, and the division below then becomes
-            ' CInt of Infinity or NaN, which throws OverflowException. Nobody is paid, and the
-            ' whole pot turns into carried chips in CONTROLLA_SOLDI.
+            ' An empty winner string gives an empty array, and the division below by zero throws
+            ' DivideByZeroException. Nobody is paid, and the whole pot turns into carried chips in
+            ' CONTROLLA_SOLDI.
             ReDim arreyVincitori(lunghezza - 1)
 
             For ContG = 0 To lunghezza - 1
@@ -458,7 +457,8 @@ Partial Public Class Form1
                     ' qua lavoro sulla possibilità di altro giocatore all-in che vince con piu punti quindi il piatto
                     If VARGiocatoreVincitorePIATTO.Length = 1 Then
                         If cGiocatore(CInt(VARGiocatoreVincitorePIATTO)).RITORNA_STATO_GIOCATORE = cAllIn Then
-                            ValorePiatto = RITORNA_SOLDI_VINCITORE_IN_ALL_IN(arreyVincitori(0))
+                            ' What the runner-up matched, less what the winner has already taken.
+                            ValorePiatto = Math.Max(RITORNA_SOLDI_VINCITORE_IN_ALL_IN(CInt(VARGiocatoreVincitorePIATTO)) - ValorePiatto, 0)
                             ' Verifico se si deve scomodicare il giocatore che ha " toppato"
                             If ValorePiatto < ValorePiattoTemp Then
                                 ValorePiattoTemp = ValorePiatto
@@ -483,9 +483,9 @@ Partial Public Class Form1
                             arreyVincitori(ContG) = CInt(VARGiocatoreVincitorePIATTO.Substring(ContG, 1))
                         Next
 
-                        ' Second-place ties split only the remainder, rounded by CInt like the
-                        ' main split.
-                        ValorePiatto = CInt(ValorePiattoTemp / lunghezza)
+                        ' Second-place ties split only the remainder, by integer division like
+                        ' the main split.
+                        ValorePiatto = ValorePiattoTemp \ lunghezza
 
                         For ContN = 0 To lunghezza - 1
                             cGiocatore(arreyVincitori(ContN)).VINCI_SOLDI(ValorePiatto)
@@ -508,9 +508,9 @@ Partial Public Class Form1
             End If
 
             LBLDecisioneGiocatore.Text = ""
-            ' CInt rounds halves to even. So 100 among 3 gives 33 each and leaves 1 unpaid, while
-            ' 103 between 2 gives 52 each and pays out 1 more than the pot.
-            ValorePiatto = CInt(ValorePiatto / lunghezza)
+            ' Integer division: 100 among 3 gives 33 each and 103 between 2 gives 51 each, and
+            ' CONTROLLA_SOLDI carries the chip left over to the next pot.
+            ValorePiatto = ValorePiatto \ lunghezza
             For ContN = 0 To lunghezza - 1
                 cGiocatore(arreyVincitori(ContN)).VINCI_SOLDI(ValorePiatto)
                 LBLDecisioneGiocatore.Text &= "Vince " & ValorePiatto & " fish il giocatore " & arreyVincitori(ContN) & vbCrLf

@@ -100,32 +100,32 @@ Partial Public Class Form1
                     Fish_da_ridare_a_ognuno = RITORNA_SOLDI_VINCITORE_IN_ALL_IN(NumeriVincitori(0))
                     cGiocatore(NumeriVincitori(0)).VINCI_SOLDI(Fish_da_ridare_a_ognuno)
                     LBLDecisioneGiocatore.Text = "Vince " & Fish_da_ridare_a_ognuno & " fish il giocatore " & NumeriVincitori(0) & Chr(13) & Chr(10)
-                    REFRESH_SOLDI_GIOCATORE(NumeriVincitori(NumeriVincitori(0)))
+                    REFRESH_SOLDI_GIOCATORE(NumeriVincitori(0))
                     Fish_da_ridare_a_Vincitore_Normale = Fish_da_ridare_a_Vincitore_Normale - Fish_da_ridare_a_ognuno
 
                     ''adesso devo assegnare i soldi al vincitore normale, che può essere o un singolo oppure N giocatori uguali, da indicare in cVincitore2
                     If cVincitore2.Length = 1 Then
-                        cGiocatore(cVincitore2).VINCI_SOLDI(Fish_da_ridare_a_ognuno)
-                        LBLDecisioneGiocatore.Text += "Vince " & Fish_da_ridare_a_ognuno & " fish il giocatore " & CType(cVincitore2, Integer) & Chr(13) & Chr(10)
-                        REFRESH_SOLDI_GIOCATORE(NumeriVincitori(cVincitore2))
+                        cGiocatore(cVincitore2).VINCI_SOLDI(Fish_da_ridare_a_Vincitore_Normale)
+                        LBLDecisioneGiocatore.Text += "Vince " & Fish_da_ridare_a_Vincitore_Normale & " fish il giocatore " & CType(cVincitore2, Integer) & Chr(13) & Chr(10)
+                        REFRESH_SOLDI_GIOCATORE(CType(cVincitore2, Integer))
                     Else
                         numero_giocatori_vincitore = cVincitore2.Length
                         ReDim NumeriVincitori(0 To numero_giocatori_vincitore - 1)
                         Dim m As Integer
                         For m = 0 To numero_giocatori_vincitore - 1
-                            NumeriVincitori(m) = CType(cVincitore1.Substring(m, 1), Integer)
+                            NumeriVincitori(m) = CType(cVincitore2.Substring(m, 1), Integer)
                         Next
-                        ' The quotient is rounded to Integer on assignment with banker's rounding:
-                        ' 25 over 2 gives 12 and 7 over 2 gives 4, so the shares need not add up
-                        ' to the pot.
-                        Fish_da_ridare_a_ognuno = Fish_da_ridare_a_Vincitore_Normale / numero_giocatori_vincitore
-                        For m = 0 To numero_giocatori_vincitore
+                        ' Integer division: 25 over 2 gives 12 each, and what is left over is
+                        ' carried to the next pot by CONTROLLA_SOLDI.
+                        Fish_da_ridare_a_ognuno = Fish_da_ridare_a_Vincitore_Normale \ numero_giocatori_vincitore
+                        For m = 0 To numero_giocatori_vincitore - 1
                             cGiocatore(NumeriVincitori(m)).VINCI_SOLDI(Fish_da_ridare_a_ognuno)
                             LBLDecisioneGiocatore.Text += "Vince " & Fish_da_ridare_a_ognuno & " fish il giocatore " & NumeriVincitori(m) & Chr(13) & Chr(10)
                             REFRESH_SOLDI_GIOCATORE(NumeriVincitori(m))
                         Next
                     End If
                     cGiocatoreVincitoreAllIn = True
+                    Exit Sub
                 End If
 
                 ' With a single winner not in all-in, this pays the whole pot read into
@@ -135,9 +135,9 @@ Partial Public Class Form1
                 REFRESH_SOLDI_GIOCATORE(NumeriVincitori(0))
             Else
                 LBLDecisioneGiocatore.Text = ""
-                ' Same rounding on assignment: 25 over 2 gives 12 to each.
-                Fish_da_ridare_a_ognuno = Fish_da_ridare_a_ognuno / numero_giocatori_vincitore
-                For i = 0 To numero_giocatori_vincitore
+                ' Same integer division: 25 over 2 gives 12 to each.
+                Fish_da_ridare_a_ognuno = Fish_da_ridare_a_ognuno \ numero_giocatori_vincitore
+                For i = 0 To numero_giocatori_vincitore - 1
                     cGiocatore(NumeriVincitori(i)).VINCI_SOLDI(Fish_da_ridare_a_ognuno)
                     LBLDecisioneGiocatore.Text += "Vince " & Fish_da_ridare_a_ognuno & " fish il giocatore " & NumeriVincitori(i) & Chr(13) & Chr(10)
                     REFRESH_SOLDI_GIOCATORE(NumeriVincitori(i))

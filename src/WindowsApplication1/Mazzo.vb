@@ -3,6 +3,8 @@ Public Class Mazzo
     Public Carte() As String = New String() {"1Q", "2Q", "3Q", "4Q", "5Q", "6Q", "7Q", "8Q", "9Q", "DQ", "JQ", "QQ", "KQ", "1C", "2C", "3C", "4C", "5C", "6C", "7C", "8C", "9C", "DC", "JC", "QC", "KC", "1F", "2F", "3F", "4F", "5F", "6F", "7F", "8F", "9F", "DF", "JF", "QF", "KF", "1P", "2P", "3P", "4P", "5P", "6P", "7P", "8P", "9P", "DP", "JP", "QP", "KP"}
     Public CarteMescolate(51) As String
     Public NDiCarta As Integer = -1
+    ' One generator for every deck, so decks made within the same clock tick are not shuffled alike.
+    Private Shared Gen As New Random
 
     Sub New()
         MESCOLA_MAZZO()
@@ -19,7 +21,6 @@ Public Class Mazzo
     Sub MESCOLA_MAZZO()
         ' The shuffle overwrites Carte, so it must be refilled first.
         RIPRISTINA_MAZZO()
-        Dim Gen As New Random
         Dim p As Integer
         For x As Integer = 0 To 51
             p = Gen.Next(0, 52 - x)

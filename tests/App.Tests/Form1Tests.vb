@@ -142,6 +142,26 @@ Public Class Form1Tests
             Assert.Equal(3, Tavolo.cGiocatore(0).RITORNA_PUNTATA(1))
         End Using
 
+        ' The same call with 2 fish left goes all in with them.
+        Using Tavolo As Form1 = Apri(2)
+            Tavolo.CMDNuovaMano.PerformClick()
+            Tavolo.cGiocatore(2).cCarte = "AQAF"
+            Aspetta(Function() TurnoUmano(Tavolo))
+            Tavolo.CMDGioco.PerformClick()
+            Aspetta(Function() TurnoUmano(Tavolo) AndAlso Tavolo.CNumeroDiMano = 4)
+            Tavolo.cGiocatore(0).IMPOSTA_SOLDI_INIZIALI(2)
+            Tavolo.cPuntata = 3
+            Tavolo.cRilancioGlobale = True
+            Tavolo.ciRilancio = Array.IndexOf(Tavolo.cArreyGiocatori, 0)
+            Tavolo.cNGiocatoreRilancio = (Tavolo.ciRilancio + 1) Mod Tavolo.cArreyGiocatori.Length
+            Tavolo.TimerRilancio.Start()
+            Aspetta(Function() Tavolo.cTurnoRilancio)
+            Tavolo.CMDGioco.PerformClick()
+            Assert.Equal(0, Tavolo.cGiocatore(0).RITORNA_SOLDI_GIOCATORE)
+            Assert.Equal(2, Tavolo.cGiocatore(0).RITORNA_PUNTATA(1))
+            Assert.Equal(Tavolo.cAllIn, Tavolo.cGiocatore(0).RITORNA_STATO_GIOCATORE)
+        End Using
+
         ' His fold on the flop, last to act, after seat 2 raised 3 over seat 1's check: seat 1
         ' still matches the raise or folds before the next card is turned.
         Using Tavolo As Form1 = Apri(2)
@@ -164,6 +184,21 @@ Public Class Form1Tests
 
             Aspetta(Function() Tavolo.CNumeroDiMano = 5)
             Assert.True(Tavolo.cGiocatore(1).RITORNA_PUNTATA(1) = 3 OrElse Tavolo.cGiocatore(1).RITORNA_STATO_GIOCATORE = Tavolo.cLascio)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AComputerSeatCallsABetEqualToTheOneItWouldMake()
+        Using Tavolo As Form1 = Apri(2)
+            ' On the flop seat 1 holds a pair of nines and, bold, would bet 5: the bet to call.
+            Tavolo.CNumeroDiMano = 4
+            Tavolo.cPuntata = 5
+            Tavolo.cGiocatore(1).cCarte = "9F5P2C7P9Q"
+            Tavolo.cGiocatore(1).cCoraggio = 1000
+            Tavolo.DECISIONI_SULLE_CARTE_SECONDA_MANO_TIMER(1)
+            Assert.Equal(Tavolo.cGioco, Tavolo.cGiocatore(1).RITORNA_STATO_GIOCATORE)
+            Assert.Equal(20, Tavolo.cGiocatore(1).RITORNA_SOLDI_GIOCATORE)
+            Assert.Equal(5, Tavolo.cGiocatore(1).RITORNA_PUNTATA(1))
         End Using
     End Sub
 
@@ -209,14 +244,25 @@ Public Class Form1Tests
             Assert.Equal(22, Vinto(Tavolo, 1, Primo))
             Assert.Equal(0, Vinto(Tavolo, 0, Umano))
 
-            ' Equal hands split the pot.
+            ' Equal hands split the pot of 11, and the odd chip is left for the next pot.
             Tavolo.cArreyGiocatori = New Integer() {2, 3, 0}
             Dim Secondo As Integer = Siedi(Tavolo, 2, "KQ4C", Tavolo.cGioco, 1, 3)
             Dim Terzo As Integer = Siedi(Tavolo, 3, "KF4Q", Tavolo.cGioco, 1, 3)
-            Siedi(Tavolo, 0, "8Q5P", Tavolo.cLascio, 1, 1)
+            Siedi(Tavolo, 0, "8Q5P", Tavolo.cLascio, 1, 2)
             Tavolo.FINE_PARTITA()
             Assert.Equal(5, Vinto(Tavolo, 2, Secondo))
             Assert.Equal(5, Vinto(Tavolo, 3, Terzo))
+
+            ' Two pairs with kings on top: threes over twos beat twos with an ace.
+            Tavolo.cArreyGiocatori = New Integer() {2, 3, 0}
+            Secondo = Siedi(Tavolo, 2, "AQ2P", Tavolo.cGioco, 1, 2)
+            Terzo = Siedi(Tavolo, 3, "3Q2F", Tavolo.cGioco, 1, 2)
+            Siedi(Tavolo, 0, "8Q5P", Tavolo.cLascio, 1)
+            Tavolo.cGiocatore(2).cCarte = "AQ2PKCKF2C3P9Q"
+            Tavolo.cGiocatore(3).cCarte = "3Q2FKCKF2C3P9Q"
+            Tavolo.FINE_PARTITA()
+            Assert.Equal(0, Vinto(Tavolo, 2, Secondo))
+            Assert.Equal(7, Vinto(Tavolo, 3, Terzo))
 
             ' An all-in winner who put in 3 wins 3 from each seat, folded seat 1 included, and
             ' the runner-up, seat 3, the rest.
@@ -228,6 +274,17 @@ Public Class Form1Tests
             Tavolo.FINE_PARTITA()
             Assert.Equal(10, Vinto(Tavolo, 2, Secondo))
             Assert.Equal(8, Vinto(Tavolo, 3, Terzo))
+            Assert.Equal(0, Vinto(Tavolo, 0, Umano))
+
+            ' A runner-up also all in, who put in 4, wins what it matched beyond the winner's 7.
+            Tavolo.cArreyGiocatori = New Integer() {2, 3, 0}
+            Siedi(Tavolo, 1, "5Q6P", Tavolo.cLascio, 1)
+            Secondo = Siedi(Tavolo, 2, "AQAF", Tavolo.cAllIn, 1, 1)
+            Terzo = Siedi(Tavolo, 3, "QPQC", Tavolo.cAllIn, 1, 3)
+            Umano = Siedi(Tavolo, 0, "8Q4P", Tavolo.cGioco, 1, 9)
+            Tavolo.FINE_PARTITA()
+            Assert.Equal(7, Vinto(Tavolo, 2, Secondo))
+            Assert.Equal(4, Vinto(Tavolo, 3, Terzo))
             Assert.Equal(0, Vinto(Tavolo, 0, Umano))
 
             ' With nobody else in play, the seats that folded get nothing back.
