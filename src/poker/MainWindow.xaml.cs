@@ -156,7 +156,7 @@ namespace poker
         private void hand_MouseUp(int i)
         {
             Storyboard sb = new Storyboard();
-            if (Hand.Count == 0)
+            if (Hand.Count == 0 || !button1.IsEnabled)
                 return;
             if (Hand.ElementAt(i).hold)
             {
@@ -471,7 +471,7 @@ namespace poker
                 list[14] = list[1];
                 if (list[0])
                 {
-                    for (int i = 1; i <= 14; i++)
+                    for (int i = 14; i >= 1; i--)
                         if (!list[i])
                         {
                             list[i] = true;
@@ -609,6 +609,7 @@ namespace poker
 
         private void button3_Click(object sender, RoutedEventArgs e)
         {
+            if (coin < 3) return;
             for (int i = Hand.Count, j = 0; j < i; j++)
             {
                 Hand.ElementAt(0).hold = false;
@@ -630,6 +631,7 @@ namespace poker
 
         private void button2_Click(object sender, RoutedEventArgs e)
         {
+            if (coin < 1) return;
             for (int i = Hand.Count, j = 0; j < i; j++)
             {
                 Hand.ElementAt(0).hold = false;
