@@ -123,44 +123,29 @@ Public Class Form1Tests
             Assert.False(TurnoUmano(Tavolo))
         End Using
 
-        ' His call of a raise of 3 made after him on the flop; seat 2 has cards to play.
-        Using Tavolo As Form1 = Apri(2)
-            Tavolo.CMDNuovaMano.PerformClick()
-            Tavolo.cGiocatore(2).cCarte = "AQAF"
-            Aspetta(Function() TurnoUmano(Tavolo))
-            Tavolo.CMDGioco.PerformClick()
-            Aspetta(Function() TurnoUmano(Tavolo) AndAlso Tavolo.CNumeroDiMano = 4)
-            Tavolo.cPuntata = 3
-            Tavolo.cRilancioGlobale = True
-            Tavolo.ciRilancio = Array.IndexOf(Tavolo.cArreyGiocatori, 0)
-            Tavolo.cNGiocatoreRilancio = (Tavolo.ciRilancio + 1) Mod Tavolo.cArreyGiocatori.Length
-            Tavolo.TimerRilancio.Start()
-            Aspetta(Function() Tavolo.cTurnoRilancio)
-            Assert.Equal("3", Tavolo.TXTPuntata.Text)
-            Tavolo.CMDGioco.PerformClick()
-            Assert.Equal(21, Tavolo.cGiocatore(0).RITORNA_SOLDI_GIOCATORE)
-            Assert.Equal(3, Tavolo.cGiocatore(0).RITORNA_PUNTATA(1))
-        End Using
-
-        ' The same call with 2 fish left goes all in with them.
-        Using Tavolo As Form1 = Apri(2)
-            Tavolo.CMDNuovaMano.PerformClick()
-            Tavolo.cGiocatore(2).cCarte = "AQAF"
-            Aspetta(Function() TurnoUmano(Tavolo))
-            Tavolo.CMDGioco.PerformClick()
-            Aspetta(Function() TurnoUmano(Tavolo) AndAlso Tavolo.CNumeroDiMano = 4)
-            Tavolo.cGiocatore(0).IMPOSTA_SOLDI_INIZIALI(2)
-            Tavolo.cPuntata = 3
-            Tavolo.cRilancioGlobale = True
-            Tavolo.ciRilancio = Array.IndexOf(Tavolo.cArreyGiocatori, 0)
-            Tavolo.cNGiocatoreRilancio = (Tavolo.ciRilancio + 1) Mod Tavolo.cArreyGiocatori.Length
-            Tavolo.TimerRilancio.Start()
-            Aspetta(Function() Tavolo.cTurnoRilancio)
-            Tavolo.CMDGioco.PerformClick()
-            Assert.Equal(0, Tavolo.cGiocatore(0).RITORNA_SOLDI_GIOCATORE)
-            Assert.Equal(2, Tavolo.cGiocatore(0).RITORNA_PUNTATA(1))
-            Assert.Equal(Tavolo.cAllIn, Tavolo.cGiocatore(0).RITORNA_STATO_GIOCATORE)
-        End Using
+        ' His call of a raise of 3 made after him on the flop, with 24 fish left and, all in, with
+        ' 2; seat 2 has cards to play.
+        For Each Soldi As Integer In New Integer() {24, 2}
+            Using Tavolo As Form1 = Apri(2)
+                Tavolo.CMDNuovaMano.PerformClick()
+                Tavolo.cGiocatore(2).cCarte = "AQAF"
+                Aspetta(Function() TurnoUmano(Tavolo))
+                Tavolo.CMDGioco.PerformClick()
+                Aspetta(Function() TurnoUmano(Tavolo) AndAlso Tavolo.CNumeroDiMano = 4)
+                Tavolo.cGiocatore(0).IMPOSTA_SOLDI_INIZIALI(Soldi)
+                Tavolo.cPuntata = 3
+                Tavolo.cRilancioGlobale = True
+                Tavolo.ciRilancio = Array.IndexOf(Tavolo.cArreyGiocatori, 0)
+                Tavolo.cNGiocatoreRilancio = (Tavolo.ciRilancio + 1) Mod Tavolo.cArreyGiocatori.Length
+                Tavolo.TimerRilancio.Start()
+                Aspetta(Function() Tavolo.cTurnoRilancio)
+                Assert.Equal("3", Tavolo.TXTPuntata.Text)
+                Tavolo.CMDGioco.PerformClick()
+                Assert.Equal(Math.Max(Soldi - 3, 0), Tavolo.cGiocatore(0).RITORNA_SOLDI_GIOCATORE)
+                Assert.Equal(Math.Min(Soldi, 3), Tavolo.cGiocatore(0).RITORNA_PUNTATA(1))
+                Assert.Equal(If(Soldi < 3, Tavolo.cAllIn, Tavolo.cGioco), Tavolo.cGiocatore(0).RITORNA_STATO_GIOCATORE)
+            End Using
+        Next
 
         ' His fold on the flop, last to act, after seat 2 raised 3 over seat 1's check: seat 1
         ' still matches the raise or folds before the next card is turned.
