@@ -258,7 +258,7 @@ Partial Public Class Form1
                         If cFine_Turno = True Then
                             cFine_TurnoUMANO = True
                         End If
-                        Timer.Start()
+                        TimerPrimeDueCarte.Start()
                         Exit Sub
                     Else
                         Try
@@ -281,7 +281,7 @@ Partial Public Class Form1
                                         cRilancioGlobale = True
                                     End If
                                 End If
-                                Timer1.Start()
+                                TimerCartaSingola.Start()
                                 If cFine_Turno = True Then
                                     cFine_TurnoUMANO = True
                                     cFine_Turno = False
@@ -300,14 +300,14 @@ Partial Public Class Form1
                     'Lascia
                     If CNumeroDiMano = 3 Then
                         GESTISCI_DECISIONE_GIOCATORE(0, cLascio, cPiccoloBuio)
-                        Timer.Start()
+                        TimerPrimeDueCarte.Start()
                         If cFine_Turno = True Then
                             PASSA_A_PRIMA_CARTA()
                         End If
                         cFine_Turno = False
                     Else
                         GESTISCI_DECISIONE_GIOCATORE(0, cLascio, cPiccoloBuio)
-                        Timer1.Start()
+                        TimerCartaSingola.Start()
                         If cFine_Turno = True Then
                             ' As after his bet, the next tick ends the round, so the seats before
                             ' him still match a raise made in it before a card is turned.
@@ -326,7 +326,7 @@ Partial Public Class Form1
                             cFine_TurnoUMANO = True
                         End If
                     End If
-                    Timer1.Start()
+                    TimerCartaSingola.Start()
 
                     cFine_Turno = False
             End Select
@@ -592,7 +592,7 @@ SaltaAttesa:
         SCEGLI_QUANTI_GIOCATORI(5)
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub CMDNGiocatori6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CMDNGiocatori6.Click
         SCEGLI_QUANTI_GIOCATORI(6)
     End Sub
 

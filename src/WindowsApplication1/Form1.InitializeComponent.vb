@@ -118,9 +118,9 @@ Partial Public Class Form1
         Me.CMDLascia = New System.Windows.Forms.Button
         Me.TXTPuntata = New System.Windows.Forms.TextBox
         Me.PICMazziere = New System.Windows.Forms.PictureBox
-        Me.Timer = New System.Windows.Forms.Timer(Me.components)
+        Me.TimerPrimeDueCarte = New System.Windows.Forms.Timer(Me.components)
         Me.LBLDecisioneGiocatore = New System.Windows.Forms.Label
-        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
+        Me.TimerCartaSingola = New System.Windows.Forms.Timer(Me.components)
         Me.CMDAumentaPuntata = New System.Windows.Forms.Button
         Me.CMDDiminuisciPuntata = New System.Windows.Forms.Button
         Me.LBLPuntata = New System.Windows.Forms.Label
@@ -140,7 +140,7 @@ Partial Public Class Form1
         Me.Carte5 = New System.Windows.Forms.Label
         Me.Carte6 = New System.Windows.Forms.Label
         Me.PANSfondo = New System.Windows.Forms.Panel
-        Me.Button1 = New System.Windows.Forms.Button
+        Me.CMDNGiocatori6 = New System.Windows.Forms.Button
         Me.CMDNGiocatori5 = New System.Windows.Forms.Button
         Me.CMDNGiocatori4 = New System.Windows.Forms.Button
         Me.CMDNGiocatori3 = New System.Windows.Forms.Button
@@ -1442,9 +1442,9 @@ Partial Public Class Form1
         Me.PICMazziere.TabIndex = 114
         Me.PICMazziere.TabStop = False
         '
-        'Timer
+        'TimerPrimeDueCarte
         '
-        Me.Timer.Interval = 500
+        Me.TimerPrimeDueCarte.Interval = 500
         '
         'LBLDecisioneGiocatore
         '
@@ -1456,9 +1456,9 @@ Partial Public Class Form1
         Me.LBLDecisioneGiocatore.TabIndex = 115
         Me.LBLDecisioneGiocatore.Text = "Poker Texas all-in " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "In Bocca al lupo" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
         '
-        'Timer1
+        'TimerCartaSingola
         '
-        Me.Timer1.Interval = 500
+        Me.TimerCartaSingola.Interval = 500
         '
         'CMDAumentaPuntata
         '
@@ -1640,7 +1640,7 @@ Partial Public Class Form1
         '
         'PANSfondo
         '
-        Me.PANSfondo.Controls.Add(Me.Button1)
+        Me.PANSfondo.Controls.Add(Me.CMDNGiocatori6)
         Me.PANSfondo.Controls.Add(Me.CMDNGiocatori5)
         Me.PANSfondo.Controls.Add(Me.CMDNGiocatori4)
         Me.PANSfondo.Controls.Add(Me.CMDNGiocatori3)
@@ -1652,16 +1652,16 @@ Partial Public Class Form1
         Me.PANSfondo.Size = New System.Drawing.Size(886, 515)
         Me.PANSfondo.TabIndex = 135
         '
-        'Button1
+        'CMDNGiocatori6
         '
-        Me.Button1.BackColor = System.Drawing.SystemColors.Control
-        Me.Button1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button1.Location = New System.Drawing.Point(695, 444)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(110, 28)
-        Me.Button1.TabIndex = 6
-        Me.Button1.Text = "6 Giocatori"
-        Me.Button1.UseVisualStyleBackColor = False
+        Me.CMDNGiocatori6.BackColor = System.Drawing.SystemColors.Control
+        Me.CMDNGiocatori6.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CMDNGiocatori6.Location = New System.Drawing.Point(695, 444)
+        Me.CMDNGiocatori6.Name = "CMDNGiocatori6"
+        Me.CMDNGiocatori6.Size = New System.Drawing.Size(110, 28)
+        Me.CMDNGiocatori6.TabIndex = 6
+        Me.CMDNGiocatori6.Text = "6 Giocatori"
+        Me.CMDNGiocatori6.UseVisualStyleBackColor = False
         '
         'CMDNGiocatori5
         '

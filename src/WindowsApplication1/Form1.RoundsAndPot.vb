@@ -121,8 +121,8 @@ Partial Public Class Form1
         CType(Me.Controls("Giocatore" & cArreyGiocatori(0)), Label).Text = cSTRPiccoloBuio
         ' Starts at 1 because entry 0 has already paid the small blind.
         cNGiocatoreTurno = 1
-        Timer.Interval = 500
-        Timer.Start()
+        TimerPrimeDueCarte.Interval = 500
+        TimerPrimeDueCarte.Start()
     End Sub
 
     Sub CANCELLA_DECISIONI_GIOCATORI()
@@ -149,9 +149,9 @@ Partial Public Class Form1
     End Sub
 
     Sub PASSA_A_PRIMA_CARTA()
-        Timer.Stop()
+        TimerPrimeDueCarte.Stop()
         ' Moves from pre-flop (3) to the first table-card round (4); the later rounds are driven
-        ' by Timer1 instead of Timer.
+        ' by TimerCartaSingola instead of TimerPrimeDueCarte.
         CNumeroDiMano = CNumeroDiMano + 1
         DISTRIBUISCI_CARTA_SUL_TAVOLO(1, CNumeroGiocatori)
         DISTRIBUISCI_CARTA_SUL_TAVOLO(2, CNumeroGiocatori)
@@ -163,15 +163,15 @@ Partial Public Class Form1
         MODIFICA_ARREY_POSIZIONE_GIOCATORI(False)
         LBLDecisioneGiocatore.Text &= vbCrLf & vbCrLf & "Numero di Giocatori: " & I + 1
         CANCELLA_DECISIONI_GIOCATORI()
-        Timer1.Interval = 1000
-        Timer1.Start()
+        TimerCartaSingola.Interval = 1000
+        TimerCartaSingola.Start()
     End Sub
 
     Sub GIRA_CARTA_SINGOLA()
-        Timer1.Stop()
+        TimerCartaSingola.Stop()
         PREPARA_PER_GIRARE_CARTE()
-        Timer1.Interval = 1000
-        Timer1.Start()
+        TimerCartaSingola.Interval = 1000
+        TimerCartaSingola.Start()
     End Sub
 
     Sub PREPARA_PER_GIRARE_CARTE()
@@ -184,7 +184,7 @@ Partial Public Class Form1
         AGGIUNGI_NUOVA_CARTA()
     End Sub
 
-    Private Sub TEMPORIZZA_DECISIONE_PRIME_DUE_CARTE(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer.Tick
+    Private Sub TEMPORIZZA_DECISIONE_PRIME_DUE_CARTE(ByVal sender As Object, ByVal e As System.EventArgs) Handles TimerPrimeDueCarte.Tick
         Dim I As Integer
         Dim Valore As Integer
 
@@ -208,7 +208,7 @@ Partial Public Class Form1
                 ' tick until it is started again.
                 LBLDecisioneGiocatore.Text = "è il tuo turno" & vbCrLf & "decidi cosa fare ... "
                 IMPOSTAZIONI_GIOCO_IN_CORSO_PRIMA_MANO()
-                Timer.Stop()
+                TimerPrimeDueCarte.Stop()
                 Exit Sub
             End If
 
@@ -216,7 +216,7 @@ Partial Public Class Form1
             ' Random.Next throws ArgumentOutOfRangeException if TempoMassimo is below 200, and its
             ' upper bound is exclusive.
             Valore = T.Next(200, TempoMassimo)
-            Timer.Interval = Valore
+            TimerPrimeDueCarte.Interval = Valore
             cNGiocatoreTurno = cNGiocatoreTurno + 1
             If cFine_Turno = False Then Exit Sub
         End If
@@ -225,7 +225,7 @@ Partial Public Class Form1
         cFine_Turno = False
     End Sub
 
-    Private Sub TEMPORIZZA_DECISIONE_CARTA_SINGOLA(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+    Private Sub TEMPORIZZA_DECISIONE_CARTA_SINGOLA(ByVal sender As Object, ByVal e As System.EventArgs) Handles TimerCartaSingola.Tick
         Dim I As Integer
         Dim Valore As Integer
 
@@ -261,7 +261,7 @@ Partial Public Class Form1
                     IMPOSTAZIONI_TURNO_GIOCATORE(False)
                 End If
 
-                Timer1.Stop()
+                TimerCartaSingola.Stop()
                 Exit Sub
             End If
 
@@ -274,7 +274,7 @@ Partial Public Class Form1
             Dim T As New Random
             ' The same applies here with a lower bound of 250.
             Valore = T.Next(250, TempoMassimo)
-            Timer1.Interval = Valore
+            TimerCartaSingola.Interval = Valore
             cNGiocatoreTurno = cNGiocatoreTurno + 1
             If cFine_Turno = False Then Exit Sub
         End If
@@ -282,20 +282,20 @@ Partial Public Class Form1
         cFine_Turno = False
         ' When all but one have folded nobody is left to match a raise, so the hand ends here.
         If SOLO_UN_GIOCATORE_IN_GIOCO() = 0 Then
-            Timer1.Stop()
+            TimerCartaSingola.Stop()
             FINE_PARTITA()
             Exit Sub
         End If
 
         Select Case CNumeroDiMano
             Case 4
-                Timer1.Stop()
+                TimerCartaSingola.Stop()
                 GESTISCI_RILANCIO()
             Case 5
-                Timer1.Stop()
+                TimerCartaSingola.Stop()
                 GESTISCI_RILANCIO()
             Case 6
-                Timer1.Stop()
+                TimerCartaSingola.Stop()
                 GESTISCI_RILANCIO()
         End Select
     End Sub

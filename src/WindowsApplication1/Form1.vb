@@ -77,13 +77,9 @@ Partial Public Class Form1
     Friend WithEvents CMDLascia As System.Windows.Forms.Button
     Friend WithEvents TXTPuntata As System.Windows.Forms.TextBox
     Friend WithEvents PICMazziere As System.Windows.Forms.PictureBox
-    ''' <summary>
-    ''' This field has the same name as the Timer type. Inside this class an unqualified Timer
-    ''' refers to the field, so the type has to be written in full, as it is here.
-    ''' </summary>
-    Friend WithEvents Timer As System.Windows.Forms.Timer
+    Friend WithEvents TimerPrimeDueCarte As System.Windows.Forms.Timer
     Friend WithEvents LBLDecisioneGiocatore As System.Windows.Forms.Label
-    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents TimerCartaSingola As System.Windows.Forms.Timer
     ''' <summary>
     ''' Two separate buttons change the bet, one to raise it and one to lower it, and LBLPuntata and
     ''' TXTPuntata both sit next to them.
@@ -108,7 +104,7 @@ Partial Public Class Form1
     Friend WithEvents Carte6 As System.Windows.Forms.Label
     Friend WithEvents PANSfondo As System.Windows.Forms.Panel
     Friend WithEvents IMGSfondo As System.Windows.Forms.PictureBox
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents CMDNGiocatori6 As System.Windows.Forms.Button
     Friend WithEvents CMDNGiocatori5 As System.Windows.Forms.Button
     Friend WithEvents CMDNGiocatori4 As System.Windows.Forms.Button
     Friend WithEvents CMDNGiocatori3 As System.Windows.Forms.Button

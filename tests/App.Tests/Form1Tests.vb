@@ -209,7 +209,7 @@ Public Class Form1Tests
             Dim Prima As Integer = Tavolo.cGiocatore(1).RITORNA_SOLDI_GIOCATORE
             Dim Piatto As Integer = Tavolo.cPiatto.RITORNA_VALORE_PIATTO
             Tavolo.cFine_TurnoUMANO = True
-            Tavolo.Timer1.Start()
+            Tavolo.TimerCartaSingola.Start()
 
             Aspetta(Function() Tavolo.CMDNuovaMano.Enabled)
             Assert.Equal(Piatto, Vinto(Tavolo, 1, Prima))
@@ -288,7 +288,7 @@ Public Class Form1Tests
     Public Sub ASeatWithoutMoneyIsOutAndTheLastOneLeftEndsTheMatch()
         Using Tavolo As Form1 = Apri(1)
             Tavolo.CMDNuovaMano.PerformClick()
-            Tavolo.Timer.Stop()
+            Tavolo.TimerPrimeDueCarte.Stop()
             Tavolo.cArreyGiocatori = New Integer() {1, 0}
             Tavolo.cGiocatore(0).IMPOSTA_SOLDI_INIZIALI(0)
             Siedi(Tavolo, 0, "8Q4P", Tavolo.cAllIn, 5)
