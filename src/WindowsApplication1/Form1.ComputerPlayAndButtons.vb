@@ -212,7 +212,7 @@ Partial Public Class Form1
         Dim NumeroCarta1 As Integer
         Dim NumeroCarta2 As Integer
         Dim ControlloProgressivo As Integer = Nothing
-        Dim Variabile2 As Integer
+        Dim PuntataScelta As Integer
         Dim LunghezzaCarte As Integer
 
         StringaCarta1 = RITORNA_NOME_CARTE(Carte)
@@ -268,7 +268,7 @@ Partial Public Class Form1
         'Applico la stessa base di giocata
 
 
-        Variabile2 = 0
+        PuntataScelta = 0
 
         Indice = 0
 
@@ -289,43 +289,43 @@ Partial Public Class Form1
                 ' from the cards after the first four characters.
                 If NumeroCarta1 = NumeroCarta2 Then
 
-                    Variabile2 = PUNTATA(0, Coraggio, 70, 1, 100, 2, 200, 1, 300, 1)
+                    PuntataScelta = PUNTATA(0, Coraggio, 70, 1, 100, 2, 200, 1, 300, 1)
 
                 End If
 
 
                 Select Case StringaCarta1.Substring(0, 1)
                     Case "C"
-                        Variabile2 = PUNTATA(0, Coraggio, 40, 1, 60, 2, 90, 3, 110, 4)
+                        PuntataScelta = PUNTATA(0, Coraggio, 40, 1, 60, 2, 90, 3, 110, 4)
                         ' Coraggio / 10 is floating division: Coraggio 25 gives 2 + 2.5 = 4.5
                         ' before it is stored in cRilancioMassimo.
                         cGiocatore(NGiocatore).cRilancioMassimo = 2 + Coraggio / 10
 
                     Case "D"
-                        Variabile2 = PUNTATA(1, Coraggio, 30, 1, 50, 2, 80, 3, 90, 4)
+                        PuntataScelta = PUNTATA(1, Coraggio, 30, 1, 50, 2, 80, 3, 90, 4)
                         cGiocatore(NGiocatore).cRilancioMassimo = 3 + Coraggio / 10
 
                     Case "T"
-                        Variabile2 = PUNTATA(2, Coraggio, 20, 3, 40, 4, 50, 5, 95, 6)
+                        PuntataScelta = PUNTATA(2, Coraggio, 20, 3, 40, 4, 50, 5, 95, 6)
                         cGiocatore(NGiocatore).cRilancioMassimo = 4 + Coraggio / 10
 
                     Case "S"
-                        Variabile2 = PUNTATA(3, Coraggio, 10, 1, 30, 2, 50, 3, 60, 5)
+                        PuntataScelta = PUNTATA(3, Coraggio, 10, 1, 30, 2, 50, 3, 60, 5)
                         cGiocatore(NGiocatore).cRilancioMassimo = 5 + Coraggio / 10
 
 
                     Case "L"
-                        Variabile2 = PUNTATA(3, Coraggio, 10, 2, 30, 3, 50, 4, 70, 6)
+                        PuntataScelta = PUNTATA(3, Coraggio, 10, 2, 30, 3, 50, 4, 70, 6)
                         cGiocatore(NGiocatore).cRilancioMassimo = 5 + Coraggio / 10
 
 
                     Case "F"
-                        Variabile2 = PUNTATA(4, Coraggio, 10, 2, 30, 3, 50, 5, 70, 7)
+                        PuntataScelta = PUNTATA(4, Coraggio, 10, 2, 30, 3, 50, 5, 70, 7)
                         cGiocatore(NGiocatore).cRilancioMassimo = 6 + Coraggio / 10
 
 
                     Case "P"
-                        Variabile2 = PUNTATA(6, Coraggio, 5, 3, 20, 4, 40, 6, 60, 8)
+                        PuntataScelta = PUNTATA(6, Coraggio, 5, 3, 20, 4, 40, 6, 60, 8)
                         cGiocatore(NGiocatore).cRilancioMassimo = 15 + Coraggio / 10
 
 
@@ -336,41 +336,41 @@ Partial Public Class Form1
 
                 If NumeroCarta1 = NumeroCarta2 Then
 
-                    Variabile2 = PUNTATA(0, Coraggio, 70, 1, 100, 2, 0, 0, 0, 0)
+                    PuntataScelta = PUNTATA(0, Coraggio, 70, 1, 100, 2, 0, 0, 0, 0)
 
                 End If
 
 
                 Select Case StringaCarta1.Substring(0, 1)
                     Case "C"
-                        Variabile2 = PUNTATA(0, Coraggio, 40, 1, 60, 2, 90, 3, 0, 0)
+                        PuntataScelta = PUNTATA(0, Coraggio, 40, 1, 60, 2, 90, 3, 0, 0)
                         cGiocatore(NGiocatore).cRilancioMassimo = 2 + Coraggio / 10
 
                     Case "D"
-                        Variabile2 = PUNTATA(1, Coraggio, 30, 1, 50, 2, 80, 3, 90, 4)
+                        PuntataScelta = PUNTATA(1, Coraggio, 30, 1, 50, 2, 80, 3, 90, 4)
                         cGiocatore(NGiocatore).cRilancioMassimo = 3 + Coraggio / 10
 
                     Case "T"
-                        Variabile2 = PUNTATA(2, Coraggio, 20, 3, 40, 4, 50, 5, 95, 6)
+                        PuntataScelta = PUNTATA(2, Coraggio, 20, 3, 40, 4, 50, 5, 95, 6)
                         cGiocatore(NGiocatore).cRilancioMassimo = 4 + Coraggio / 10
 
                     Case "S"
-                        Variabile2 = PUNTATA(3, Coraggio, 10, 1, 30, 2, 50, 3, 60, 5)
+                        PuntataScelta = PUNTATA(3, Coraggio, 10, 1, 30, 2, 50, 3, 60, 5)
                         cGiocatore(NGiocatore).cRilancioMassimo = 5 + Coraggio / 10
 
 
                     Case "L"
-                        Variabile2 = PUNTATA(3, Coraggio, 10, 2, 30, 3, 50, 4, 70, 6)
+                        PuntataScelta = PUNTATA(3, Coraggio, 10, 2, 30, 3, 50, 4, 70, 6)
                         cGiocatore(NGiocatore).cRilancioMassimo = 5 + Coraggio / 10
 
 
                     Case "F"
-                        Variabile2 = PUNTATA(4, Coraggio, 10, 2, 30, 3, 50, 5, 70, 7)
+                        PuntataScelta = PUNTATA(4, Coraggio, 10, 2, 30, 3, 50, 5, 70, 7)
                         cGiocatore(NGiocatore).cRilancioMassimo = 6 + Coraggio / 10
 
 
                     Case "P"
-                        Variabile2 = PUNTATA(6, Coraggio, 5, 3, 20, 4, 40, 6, 60, 8)
+                        PuntataScelta = PUNTATA(6, Coraggio, 5, 3, 20, 4, 40, 6, 60, 8)
                         cGiocatore(NGiocatore).cRilancioMassimo = 15 + Coraggio / 10
 
 
@@ -381,41 +381,41 @@ Partial Public Class Form1
 
                 If NumeroCarta1 = NumeroCarta2 Then
 
-                    Variabile2 = PUNTATA(0, Coraggio, 70, 1, 100, 2, 0, 0, 0, 0)
+                    PuntataScelta = PUNTATA(0, Coraggio, 70, 1, 100, 2, 0, 0, 0, 0)
 
                 End If
 
 
                 Select Case StringaCarta1.Substring(0, 1)
                     Case "C"
-                        Variabile2 = PUNTATA(0, Coraggio, 40, 1, 60, 2, 90, 3, 0, 0)
+                        PuntataScelta = PUNTATA(0, Coraggio, 40, 1, 60, 2, 90, 3, 0, 0)
                         cGiocatore(NGiocatore).cRilancioMassimo = 2 + Coraggio / 10
 
                     Case "D"
-                        Variabile2 = PUNTATA(1, Coraggio, 30, 1, 50, 2, 80, 3, 90, 4)
+                        PuntataScelta = PUNTATA(1, Coraggio, 30, 1, 50, 2, 80, 3, 90, 4)
                         cGiocatore(NGiocatore).cRilancioMassimo = 3 + Coraggio / 10
 
                     Case "T"
-                        Variabile2 = PUNTATA(2, Coraggio, 20, 3, 40, 4, 50, 5, 95, 6)
+                        PuntataScelta = PUNTATA(2, Coraggio, 20, 3, 40, 4, 50, 5, 95, 6)
                         cGiocatore(NGiocatore).cRilancioMassimo = 4 + Coraggio / 10
 
                     Case "S"
-                        Variabile2 = PUNTATA(3, Coraggio, 10, 1, 30, 2, 50, 3, 60, 5)
+                        PuntataScelta = PUNTATA(3, Coraggio, 10, 1, 30, 2, 50, 3, 60, 5)
                         cGiocatore(NGiocatore).cRilancioMassimo = 5 + Coraggio / 10
 
 
                     Case "L"
-                        Variabile2 = PUNTATA(3, Coraggio, 10, 2, 30, 3, 50, 4, 70, 6)
+                        PuntataScelta = PUNTATA(3, Coraggio, 10, 2, 30, 3, 50, 4, 70, 6)
                         cGiocatore(NGiocatore).cRilancioMassimo = 5 + Coraggio / 10
 
 
                     Case "F"
-                        Variabile2 = PUNTATA(4, Coraggio, 10, 2, 30, 3, 50, 5, 70, 7)
+                        PuntataScelta = PUNTATA(4, Coraggio, 10, 2, 30, 3, 50, 5, 70, 7)
                         cGiocatore(NGiocatore).cRilancioMassimo = 6 + Coraggio / 10
 
 
                     Case "P"
-                        Variabile2 = PUNTATA(6, Coraggio, 5, 3, 20, 4, 40, 6, 60, 8)
+                        PuntataScelta = PUNTATA(6, Coraggio, 5, 3, 20, 4, 40, 6, 60, 8)
                         cGiocatore(NGiocatore).cRilancioMassimo = 15 + Coraggio / 10
 
 
@@ -423,22 +423,22 @@ Partial Public Class Form1
         End Select
 
 
-        ' Variabile2 is 0 when CNumeroDiMano is outside 4 to 6, when no letter matched, or when
+        ' PuntataScelta is 0 when CNumeroDiMano is outside 4 to 6, when no letter matched, or when
         ' PUNTATA fell through. In all of these the player checks.
-        If Variabile2 = 0 Then Return cVedo
+        If PuntataScelta = 0 Then Return cVedo
 
         ' The player bets only with money strictly greater than the bet; equal or less goes
         ' all-in. Only a bet strictly above cPuntata raises, and it updates the shared cPuntata
         ' and cRilancio. A bet equal to cPuntata calls it, and a lower one folds.
-        If cGiocatore(NGiocatore).RITORNA_SOLDI_GIOCATORE > Variabile2 Then
+        If cGiocatore(NGiocatore).RITORNA_SOLDI_GIOCATORE > PuntataScelta Then
 
-            If Variabile2 > cPuntata Then
+            If PuntataScelta > cPuntata Then
 
                 cRilancio = True
-                cPuntata = Variabile2
+                cPuntata = PuntataScelta
                 StringaDaEseguire = cGioco
 
-            ElseIf Variabile2 = cPuntata Then
+            ElseIf PuntataScelta = cPuntata Then
 
                 StringaDaEseguire = cGioco
 

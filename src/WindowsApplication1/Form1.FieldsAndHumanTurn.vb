@@ -535,7 +535,7 @@ SaltaAttesa:
     Public Function RITORNA_SOLDI_VINCITORE_IN_ALL_IN(ByVal Giocatore_Vincente As Integer) As Integer
         'Ricava il valore che serve a saper se giocatore_vincente ha puntato di più o meno
 
-        Dim puntate_giocatore_vincente, str_puntate_giocatore, Soldi_a_Vincitore_in_all_in As Integer
+        Dim puntate_giocatore_vincente, puntate_giocatore, Soldi_a_Vincitore_in_all_in As Integer
         Soldi_a_Vincitore_in_all_in = 0
         Dim abbiamo_superato_i_soldi As Boolean
         Dim Ciclo As Integer = 0
@@ -543,13 +543,13 @@ SaltaAttesa:
             abbiamo_superato_i_soldi = False
             For i As Integer = 0 To cNumeroGiocatoriGlobali
                 'AZZERATO A OGNI NUOVA MANO DA MODIFICA_STATO_GIOCATORE_FINE_PARTITA
-                str_puntate_giocatore = cGiocatore(i).RITORNA_PUNTATA_GIOCATORE_SPECIFICA(Ciclo)
+                puntate_giocatore = cGiocatore(i).RITORNA_PUNTATA_GIOCATORE_SPECIFICA(Ciclo)
                 puntate_giocatore_vincente = cGiocatore(Giocatore_Vincente).RITORNA_PUNTATA_GIOCATORE_SPECIFICA(Ciclo)
                 'prendo il valore minino 
                 'ESEMPIO: Se nella seconda mandata un giocatore gioca 6 fish, ed il vincente ha giocato 3
                 'setto Soldi_a_Vincitore_in_all_in = 3
-                Soldi_a_Vincitore_in_all_in += Math.Min(str_puntate_giocatore, puntate_giocatore_vincente)
-                If puntate_giocatore_vincente < str_puntate_giocatore Then
+                Soldi_a_Vincitore_in_all_in += Math.Min(puntate_giocatore, puntate_giocatore_vincente)
+                If puntate_giocatore_vincente < puntate_giocatore Then
                     abbiamo_superato_i_soldi = True
                 End If
             Next

@@ -390,7 +390,7 @@ Partial Public Class Form1
     Sub CONTROLLA_SOLDI()
         Dim SIS As Integer
         Dim SA As Integer
-        Dim Temp As Integer
+        Dim SoldiAttesi As Integer
 
         SIS = 0
         For SA = 0 To cNumeroGiocatoriGlobali
@@ -400,13 +400,13 @@ Partial Public Class Form1
         TextBox3.Text = SIS
         ' The expected total assumes every seat from 0 to cNumeroGiocatoriGlobali started with
         ' Soldi_Iniziali. For 5 seats with 1000 each that is 5000, so a sum of 4998 carries 2.
-        Temp = (cNumeroGiocatoriGlobali + 1) * Soldi_Iniziali
-        If SIS <> Temp Then
-            Dim R As Integer
-            R = Temp - SIS
+        SoldiAttesi = (cNumeroGiocatoriGlobali + 1) * Soldi_Iniziali
+        If SIS <> SoldiAttesi Then
+            Dim SoldiMancanti As Integer
+            SoldiMancanti = SoldiAttesi - SIS
             ' This overwrites rather than adds, and the next new hand puts it into the pot.
-            cSoldiNonDati = R
-            LBLDecisioneGiocatore.Text &= "Il piatto del prossimo giro parte da " & R & " fish"
+            cSoldiNonDati = SoldiMancanti
+            LBLDecisioneGiocatore.Text &= "Il piatto del prossimo giro parte da " & SoldiMancanti & " fish"
         End If
     End Sub
 
@@ -452,8 +452,8 @@ Partial Public Class Form1
                     REFRESH_SOLDI_GIOCATORE(arreyVincitori(0))
                     ValorePiattoTemp = ValorePiattoTemp - ValorePiatto
 
-                    Dim BOOLRedundand As Boolean
-                    BOOLRedundand = False
+                    Dim BOOLSecondoAllIn As Boolean
+                    BOOLSecondoAllIn = False
                     ' qua lavoro sulla possibilità di altro giocatore all-in che vince con piu punti quindi il piatto
                     If VARGiocatoreVincitorePIATTO.Length = 1 Then
                         If cGiocatore(CInt(VARGiocatoreVincitorePIATTO)).RITORNA_STATO_GIOCATORE = cAllIn Then
@@ -462,14 +462,14 @@ Partial Public Class Form1
                             ' Verifico se si deve scomodicare il giocatore che ha " toppato"
                             If ValorePiatto < ValorePiattoTemp Then
                                 ValorePiattoTemp = ValorePiatto
-                                BOOLRedundand = True
+                                BOOLSecondoAllIn = True
                             End If
                         End If
                         ' If the amount was capped lower, the difference stays unpaid and becomes
                         ' carried chips in CONTROLLA_SOLDI.
                         cGiocatore(CInt(VARGiocatoreVincitorePIATTO)).VINCI_SOLDI(ValorePiattoTemp)
                         LBLDecisioneGiocatore.Text &= "Vince 2 arrivato " & ValorePiattoTemp & " fish il giocatore " & CInt(VARGiocatoreVincitorePIATTO)
-                        If BOOLRedundand Then
+                        If BOOLSecondoAllIn Then
                             LBLDecisioneGiocatore.Text &= "(all-in)"
                         End If
                         LBLDecisioneGiocatore.Text &= vbCrLf
