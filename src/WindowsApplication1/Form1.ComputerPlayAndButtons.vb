@@ -139,12 +139,6 @@ Partial Public Class Form1
 
         Randomize()
 
-        Dim NRandom As Integer = Nothing
-        Dim Random As System.Random
-
-        Random = New System.Random
-        NRandom = Random.Next(0, 100)
-
         Dim StringaDaEseguire As String = "Errore"
 
         ' All-in players keep their state before the two-card check runs.
@@ -204,14 +198,12 @@ Partial Public Class Form1
         ' logic.
         If SOLO_UN_GIOCATORE_IN_GIOCO() = 0 Then Return cGioco
 
-        Dim Indice As Integer
         Dim Coraggio As Integer
         Dim StringaDaEseguire As String
         Dim StringaCarta1 As String
         Dim StringaCarta2 As String
         Dim NumeroCarta1 As Integer
         Dim NumeroCarta2 As Integer
-        Dim ControlloProgressivo As Integer = Nothing
         Dim PuntataScelta As Integer
         Dim LunghezzaCarte As Integer
 
@@ -269,8 +261,6 @@ Partial Public Class Form1
 
 
         PuntataScelta = 0
-
-        Indice = 0
 
         StringaDaEseguire = "Errore"
 

@@ -77,7 +77,7 @@ Partial Public Class Form1
         Dim cVincitore1 As String = TROVA_N_VINCITORE(False)
         Dim cVincitore2 As String = TROVA_N_VINCITORE(True)
         Label1.Text = cVincitore1
-        Label1.Text += Chr(13) & Chr(10) & cVincitore2
+        Label1.Text += vbCrLf & cVincitore2
         Dim i As Integer = 0
         ' Any exception ends the payout silently, and the credits already given by VINCI_SOLDI
         ' stay applied.
@@ -99,14 +99,14 @@ Partial Public Class Form1
                     ' remains goes to the seats in cVincitore2.
                     Fish_da_ridare_a_ognuno = RITORNA_SOLDI_VINCITORE_IN_ALL_IN(NumeriVincitori(0))
                     cGiocatore(NumeriVincitori(0)).VINCI_SOLDI(Fish_da_ridare_a_ognuno)
-                    LBLDecisioneGiocatore.Text = "Vince " & Fish_da_ridare_a_ognuno & " fish il giocatore " & NumeriVincitori(0) & Chr(13) & Chr(10)
+                    LBLDecisioneGiocatore.Text = "Vince " & Fish_da_ridare_a_ognuno & " fish il giocatore " & NumeriVincitori(0) & vbCrLf
                     REFRESH_SOLDI_GIOCATORE(NumeriVincitori(0))
                     Fish_da_ridare_a_Vincitore_Normale = Fish_da_ridare_a_Vincitore_Normale - Fish_da_ridare_a_ognuno
 
                     ''adesso devo assegnare i soldi al vincitore normale, che può essere o un singolo oppure N giocatori uguali, da indicare in cVincitore2
                     If cVincitore2.Length = 1 Then
                         cGiocatore(cVincitore2).VINCI_SOLDI(Fish_da_ridare_a_Vincitore_Normale)
-                        LBLDecisioneGiocatore.Text += "Vince " & Fish_da_ridare_a_Vincitore_Normale & " fish il giocatore " & CType(cVincitore2, Integer) & Chr(13) & Chr(10)
+                        LBLDecisioneGiocatore.Text += "Vince " & Fish_da_ridare_a_Vincitore_Normale & " fish il giocatore " & CType(cVincitore2, Integer) & vbCrLf
                         REFRESH_SOLDI_GIOCATORE(CType(cVincitore2, Integer))
                     Else
                         numero_giocatori_vincitore = cVincitore2.Length
@@ -120,7 +120,7 @@ Partial Public Class Form1
                         Fish_da_ridare_a_ognuno = Fish_da_ridare_a_Vincitore_Normale \ numero_giocatori_vincitore
                         For m = 0 To numero_giocatori_vincitore - 1
                             cGiocatore(NumeriVincitori(m)).VINCI_SOLDI(Fish_da_ridare_a_ognuno)
-                            LBLDecisioneGiocatore.Text += "Vince " & Fish_da_ridare_a_ognuno & " fish il giocatore " & NumeriVincitori(m) & Chr(13) & Chr(10)
+                            LBLDecisioneGiocatore.Text += "Vince " & Fish_da_ridare_a_ognuno & " fish il giocatore " & NumeriVincitori(m) & vbCrLf
                             REFRESH_SOLDI_GIOCATORE(NumeriVincitori(m))
                         Next
                     End If
@@ -130,7 +130,7 @@ Partial Public Class Form1
 
                 ' With a single winner not in all-in, this pays the whole pot read into
                 ' Fish_da_ridare_a_ognuno at the start.
-                LBLDecisioneGiocatore.Text = "Vince " & Fish_da_ridare_a_ognuno & " fish il giocatore " & NumeriVincitori(0) & Chr(13) & Chr(10)
+                LBLDecisioneGiocatore.Text = "Vince " & Fish_da_ridare_a_ognuno & " fish il giocatore " & NumeriVincitori(0) & vbCrLf
                 cGiocatore(NumeriVincitori(0)).VINCI_SOLDI(Fish_da_ridare_a_ognuno)
                 REFRESH_SOLDI_GIOCATORE(NumeriVincitori(0))
             Else
@@ -139,7 +139,7 @@ Partial Public Class Form1
                 Fish_da_ridare_a_ognuno = Fish_da_ridare_a_ognuno \ numero_giocatori_vincitore
                 For i = 0 To numero_giocatori_vincitore - 1
                     cGiocatore(NumeriVincitori(i)).VINCI_SOLDI(Fish_da_ridare_a_ognuno)
-                    LBLDecisioneGiocatore.Text += "Vince " & Fish_da_ridare_a_ognuno & " fish il giocatore " & NumeriVincitori(i) & Chr(13) & Chr(10)
+                    LBLDecisioneGiocatore.Text += "Vince " & Fish_da_ridare_a_ognuno & " fish il giocatore " & NumeriVincitori(i) & vbCrLf
                     REFRESH_SOLDI_GIOCATORE(NumeriVincitori(i))
                 Next
             End If
@@ -164,7 +164,7 @@ Partial Public Class Form1
                     cGiocatore(nGiocatori).VINCI_SOLDI(Soldi_da_ridare)
                     REFRESH_SOLDI_PIATTO()
                     REFRESH_SOLDI_GIOCATORE(nGiocatori)
-                    LBLDecisioneGiocatore.Text += "Vengono Ridati " & Soldi_da_ridare & " al giocatore " & nGiocatori & Chr(13) & Chr(10)
+                    LBLDecisioneGiocatore.Text += "Vengono Ridati " & Soldi_da_ridare & " al giocatore " & nGiocatori & vbCrLf
                 End If
             End If
         Next
@@ -401,7 +401,7 @@ Partial Public Class Form1
                 If nNGiocatoreRilancio = 0 And CDifferenzaDaAggiungereNelPiatto > 0 Then
                     'umano
                     Me.CDifferenzaDaAggiungereNelPiatto = CDifferenzaDaAggiungereNelPiatto
-                    LBLDecisioneGiocatore.Text = "è il tuo turno" & Chr(13) & Chr(10) & "decidi se andare a vedere ... "
+                    LBLDecisioneGiocatore.Text = "è il tuo turno" & vbCrLf & "decidi se andare a vedere ... "
                     IMPOSTAZIONI_TURNO_GIOCATORE(False)
                     TimerRilancio.Stop()
                     GoTo SaltaAttesa

@@ -98,7 +98,7 @@ Partial Public Class Form1
         Dim Numero As Integer
         PULISCI_CARTE_TAVOLO()
 
-        For Cont = 0 To CInt(cArreyGiocatori.Length - 1)
+        For Cont = 0 To cArreyGiocatori.Length - 1
             Numero = cArreyGiocatori(Cont)
             cGiocatore(Numero).RIAZZERA_CARTE()
         Next
@@ -129,7 +129,7 @@ Partial Public Class Form1
         Dim Cont As Integer
         Dim STRStato As String
 
-        For Cont = 0 To CInt(cArreyGiocatori.Length - 1)
+        For Cont = 0 To cArreyGiocatori.Length - 1
             STRStato = cGiocatore(cArreyGiocatori(Cont)).RITORNA_STATO_GIOCATORE
             ' All-in and game-over labels are kept so their status stays visible through later
             ' rounds.
