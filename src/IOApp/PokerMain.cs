@@ -2126,39 +2126,39 @@ namespace IOApp
 			txtTotPer.Text = totalPercent.ToString();
 
 			//Calculate the 1st place payout ie prize pool / 100 * percentage and format the result into readable format
-			double first = (Convert.ToDouble(totalPrizePool) / 100) * Convert.ToDouble(txt1stPer.Text);
+			double first = (totalPrizePool / 100) * Convert.ToDouble(txt1stPer.Text);
 			txt1stPay.Text = first.ToString("C2");
 
 			//Calculate the 2nd place payout ie prize pool / 100 * percentage and format the result into readable format
-			double second = (Convert.ToDouble(totalPrizePool))/100 * Convert.ToDouble(txt2ndPer.Text);
+			double second = totalPrizePool/100 * Convert.ToDouble(txt2ndPer.Text);
 			txt2ndPay.Text = second.ToString("C2");
 
 			//Calculate the 3rd place payout ie prize pool / 100 * percentage and format the result into readable format
-			double third = (Convert.ToDouble(totalPrizePool))/100 * Convert.ToDouble(txt3rdPer.Text);
+			double third = totalPrizePool/100 * Convert.ToDouble(txt3rdPer.Text);
 			txt3rdPay.Text = third.ToString("C2");
 
 			//Calculate the 4th place payout ie prize pool / 100 * percentage and format the result into readable format
-			double fourth = (Convert.ToDouble(totalPrizePool))/100 * Convert.ToDouble(txt4thPer.Text);
+			double fourth = totalPrizePool/100 * Convert.ToDouble(txt4thPer.Text);
 			txt4thPay.Text = fourth.ToString("C2");
 
 			//Calculate the 5th place payout ie prize pool / 100 * percentage and format the result into readable format
-			double fifth = (Convert.ToDouble(totalPrizePool))/100 * Convert.ToDouble(txt5thPer.Text);
+			double fifth = totalPrizePool/100 * Convert.ToDouble(txt5thPer.Text);
 			txt5thPay.Text = fifth.ToString("C2");
 
 			//Calculate the 6th place payout ie prize pool / 100 * percentage and format the result into readable format
-			double sixth = (Convert.ToDouble(totalPrizePool))/100 * Convert.ToDouble(txt6thPer.Text);
+			double sixth = totalPrizePool/100 * Convert.ToDouble(txt6thPer.Text);
 			txt6thPay.Text = sixth.ToString("C2");
 
 			//Calculate the 7th place payout ie prize pool / 100 * percentage and format the result into readable format
-			double seventh = (Convert.ToDouble(totalPrizePool))/100 * Convert.ToDouble(txt7thPer.Text);
+			double seventh = totalPrizePool/100 * Convert.ToDouble(txt7thPer.Text);
 			txt7thPay.Text = seventh.ToString("C2");
 
 			//Calculate the 8th place payout ie prize pool / 100 * percentage and format the result into readable format
-			double eigth = (Convert.ToDouble(totalPrizePool))/100 * Convert.ToDouble(txt8thPer.Text);
+			double eigth = totalPrizePool/100 * Convert.ToDouble(txt8thPer.Text);
 			txt8thPay.Text = eigth.ToString("C2");
 
 			//Calculate the 9th place payout ie prize pool / 100 * percentage and format the result into readable format
-			double ninth = (Convert.ToDouble(totalPrizePool))/100 * Convert.ToDouble(txt9thPer.Text);
+			double ninth = totalPrizePool/100 * Convert.ToDouble(txt9thPer.Text);
 			txt9thPay.Text = ninth.ToString("C2");
 
 			//Calculate the total payout ie first + second + third
@@ -2320,8 +2320,7 @@ namespace IOApp
 				{
 					if (str != "") 
 					{
-						string[] rec = new string[100];
-						rec = str.Split(Convert.ToChar(","));
+						string[] rec = str.Split(',');
 						add_blindsAL(Convert.ToInt32(rec[0]), Convert.ToInt32(rec[1]), Convert.ToInt32(rec[2]));
 						rec = null;
 					}
@@ -2368,8 +2367,7 @@ namespace IOApp
 			while (++index < upperBound) 
 			{
 				//Get an item out of the collection and convert it.
-				BlindsLayout objBlindsLayout = new BlindsLayout();
-				objBlindsLayout = (BlindsLayout)blindsAL[index];
+				BlindsLayout objBlindsLayout = (BlindsLayout)blindsAL[index];
 
 				//Load the item.
 				ListViewItem newItem = new ListViewItem(objBlindsLayout.blSmallBlind.ToString());
@@ -2397,8 +2395,7 @@ namespace IOApp
 			while (++index < upperBound) 
 			{
 				//Get an item out of the collection and convert it.
-				BlindsLayout objBlindsLalyout = new BlindsLayout();
-				objBlindsLalyout = (BlindsLayout)blindsAL[index];
+				BlindsLayout objBlindsLalyout = (BlindsLayout)blindsAL[index];
 
 				//Write
 				sWriter.WriteLine(objBlindsLalyout.blSmallBlind.ToString() + "," + objBlindsLalyout.blBigBlind.ToString() + "," + objBlindsLalyout.blTime.ToString());
@@ -2433,8 +2430,7 @@ namespace IOApp
 			}
 
 			//Create an object and cast the array list value into the object
-			BlindsLayout objBlindsLayout = new BlindsLayout();
-			objBlindsLayout = (BlindsLayout)blindsAL[itemNo];
+			BlindsLayout objBlindsLayout = (BlindsLayout)blindsAL[itemNo];
 
 			//Create a new Instance of the blinds form for edit mode
 			Blinds frmBlinds = new Blinds();
@@ -2467,7 +2463,7 @@ namespace IOApp
 				else if (frmBlinds.errStatus == 0)
 				{
 					blindsAL.Remove(objBlindsLayout);
-					add_blindsAL(Convert.ToInt32(frmBlinds.SmallBlind), Convert.ToInt32(frmBlinds.BigBlind), Convert.ToInt32(frmBlinds.Time));
+					add_blindsAL(frmBlinds.SmallBlind, frmBlinds.BigBlind, frmBlinds.Time);
 					blindsAL.Sort();
 
 					this.loadArrayIntoList();
@@ -2518,7 +2514,7 @@ namespace IOApp
 				}
 				else if (frmBlinds.errStatus == 0)
 				{
-					add_blindsAL(Convert.ToInt32(frmBlinds.SmallBlind), Convert.ToInt32(frmBlinds.BigBlind), Convert.ToInt32(frmBlinds.Time));
+					add_blindsAL(frmBlinds.SmallBlind, frmBlinds.BigBlind, frmBlinds.Time);
 					blindsAL.Sort();
 
 					this.loadArrayIntoList();
@@ -2549,8 +2545,7 @@ namespace IOApp
 			}
 
 			//Create an object and cast the array list value into the object
-			BlindsLayout objBlindsLayout = new BlindsLayout();
-			objBlindsLayout = (BlindsLayout)blindsAL[itemNo];
+			BlindsLayout objBlindsLayout = (BlindsLayout)blindsAL[itemNo];
 
 			//Remove the item and reload the listview
 			blindsAL.Remove(objBlindsLayout);
@@ -2571,13 +2566,13 @@ namespace IOApp
 		private void timerPoker_Tick(object sender, System.EventArgs e)
 		{
 			//Ticker to increase the elapsed timer value
-			string[] timeVal = new string[3];
+			string[] timeVal;
 			int tHour = 0;
 			int tMin = 0;
 			int tSec = 0;
 
 			string elapsTime = labTotalTime.Text;
-			timeVal = elapsTime.Split(Convert.ToChar(":"));
+			timeVal = elapsTime.Split(':');
 			tHour = Convert.ToInt32(timeVal[0]);
 			tMin = Convert.ToInt32(timeVal[1]);
 			tSec = Convert.ToInt32(timeVal[2]);
@@ -2615,7 +2610,7 @@ namespace IOApp
 			if (tournamentPaused == false) 
 			{
 				string remTime = labTimeRemaining.Text;
-				timeVal = remTime.Split(Convert.ToChar(":"));
+				timeVal = remTime.Split(':');
 				tHour = Convert.ToInt32(timeVal[0]);
 				tMin = Convert.ToInt32(timeVal[1]);
 				tSec = Convert.ToInt32(timeVal[2]);
@@ -2669,7 +2664,7 @@ namespace IOApp
 
 				//Add 1 second to the tournament time
 				string tourTime = labTournamentTime.Text;
-				timeVal = tourTime.Split(Convert.ToChar(":"));
+				timeVal = tourTime.Split(':');
 				tHour = Convert.ToInt32(timeVal[0]);
 				tMin = Convert.ToInt32(timeVal[1]);
 				tSec = Convert.ToInt32(timeVal[2]);
@@ -2708,7 +2703,7 @@ namespace IOApp
 			{
 				//Add 1 second to the break time shown as time remaining
 				string remTime = labTimeRemaining.Text;
-				timeVal = remTime.Split(Convert.ToChar(":"));
+				timeVal = remTime.Split(':');
 				tHour = Convert.ToInt32(timeVal[0]);
 				tMin = Convert.ToInt32(timeVal[1]);
 				tSec = Convert.ToInt32(timeVal[2]);
@@ -2745,7 +2740,7 @@ namespace IOApp
 
 				//Add 1 second to the total break time
 				string tourTime = labBreakTime.Text;
-				timeVal = tourTime.Split(Convert.ToChar(":"));
+				timeVal = tourTime.Split(':');
 				tHour = Convert.ToInt32(timeVal[0]);
 				tMin = Convert.ToInt32(timeVal[1]);
 				tSec = Convert.ToInt32(timeVal[2]);
